@@ -8,7 +8,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "3.5 MB"
-        __ctrl.Value = "3548"
+        __ctrl.Value = "3584"
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 168090, 54, False)
         Return __ctrl
     End Function
