@@ -48,9 +48,17 @@ Public Class PageForm
         Return Fields.Where(Function(f) f.Key = name).Select(Function(f) f.Value).FirstOrDefault()
     End Function
 
+    ''' <summary>Sets the value posted under name in its place (Nothing: not posted, as an unchecked box).</summary>
     Public Sub SetValue(name As String, value As String)
+        Dim index = Fields.FindIndex(Function(f) f.Key = name)
         Fields.RemoveAll(Function(f) f.Key = name)
-        If value IsNot Nothing Then Fields.Add(New KeyValuePair(Of String, String)(name, value))
+        If value IsNot Nothing Then Fields.Insert(If(index < 0, Fields.Count, index), New KeyValuePair(Of String, String)(name, value))
+    End Sub
+
+    ''' <summary>Checks or clears a check box as a click in the browser would.</summary>
+    Public Sub Check(name As String, checked As Boolean)
+        Dim box = Document.QuerySelector("input[name='" & name & "']")
+        SetValue(name, If(checked, If(box.GetAttribute("value"), "on"), Nothing))
     End Sub
 
     Public Sub AttachFile(name As String, fileName As String, content As Byte())

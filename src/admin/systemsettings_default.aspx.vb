@@ -24,6 +24,14 @@ Partial Public Class admin_systemsettings_default
     ''' </summary>
     Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
+    ''' <summary>
+    ''' Mono's writer indents nested tags with tabs, and inside a text area the tabs become part of the
+    ''' text that is posted back. The page renders without indentation, so each box posts what it showed.
+    ''' </summary>
+    Protected Overrides Function CreateHtmlTextWriter(tw As IO.TextWriter) As HtmlTextWriter
+        Return New HtmlTextWriter(tw, String.Empty)
+    End Function
+
     ''' <summary>The settings as the file holds them (none when there is no file yet).</summary>
     Private ReadOnly Property Stored As Dictionary(Of String, String)
         Get
@@ -131,9 +139,13 @@ Partial Public Class admin_systemsettings_default
         If SaveSettings() Then ClientScript.RegisterStartupScript(GetType(admin_systemsettings_default), "close", "window.close();", True)
     End Sub
 
-    ''' <summary>Writes every setting when the page's validators pass; otherwise writes nothing.</summary>
+    ''' <summary>Writes every setting when the page's validators pass; otherwise writes nothing and the
+    ''' validation summary lists the validators' messages.</summary>
     Private Function SaveSettings() As Boolean
-        If Not IsValid Then Return False
+        If Not IsValid Then
+            ValidationSummary1.ShowSummary = True
+            Return False
+        End If
         For Each image In BrandingImages()
             If image.Upload.UploadedFiles.Count > 0 Then
                 image.FileName.Text = image.Upload.TargetFolder & image.Upload.UploadedFiles(0).FileName

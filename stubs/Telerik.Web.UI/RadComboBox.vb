@@ -61,7 +61,7 @@ Public Class RadComboBox
 
     Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
         Dim shown As IEnumerable(Of RadComboBoxItem) = Items
-        If Sort = RadComboBoxSort.Ascending Then shown = Items.OrderBy(Function(item) item.Text, StringComparer.CurrentCultureIgnoreCase)
+        If Sort = RadComboBoxSort.Ascending Then shown = Items.OrderBy(Function(item) item.Text, StringComparer.OrdinalIgnoreCase)
         Dim selected = SelectedItem
         For Each item In shown
             writer.AddAttribute(HtmlTextWriterAttribute.Value, item.Value)
