@@ -157,11 +157,14 @@ Partial Public Class admin_systemsettings_default_aspx
             "            return true;" & vbCrLf &
             "        }" & vbCrLf &
             vbCrLf &
-            "        // Show the saved script in the editor." & vbCrLf &
+            "        // Show the saved script in the editor, the picked gallery image and the sections of the saved choices." & vbCrLf &
             "        window.addEventListener(""load"", function () {" & vbCrLf &
             "            var code = document.getElementById(""HiddenUsageTrackingCode"");" & vbCrLf &
             "            var editor = usageTrackingEditor();" & vbCrLf &
             "            if (code && editor) editor.setValue(code.value, -1);" & vbCrLf &
+            "            showPickedImage();" & vbCrLf &
+            "            showHideAccountSettings();" & vbCrLf &
+            "            showHidePasswordsOptions();" & vbCrLf &
             "        });" & vbCrLf &
             vbCrLf &
             "        function TestEmailSettings(state) {" & vbCrLf &
@@ -246,6 +249,16 @@ Partial Public Class admin_systemsettings_default_aspx
             vbCrLf &
             "        function imageNavigate(sender, args) {" & vbCrLf &
             "            setFieldValue(""BrandingImageIndex"", String(args.get_index()));" & vbCrLf &
+            "            showPickedImage();" & vbCrLf &
+            "        }" & vbCrLf &
+            vbCrLf &
+            "        // Outlines the gallery image whose index BrandingImageIndex holds." & vbCrLf &
+            "        function showPickedImage() {" & vbCrLf &
+            "            var picked = document.getElementById(""BrandingImageIndex"");" & vbCrLf &
+            "            var images = document.querySelectorAll(""#RadImageGallery1 img"");" & vbCrLf &
+            "            for (var i = 0; i < images.length; i++) {" & vbCrLf &
+            "                images[i].style.outline = picked && picked.value === String(i) ? ""3px solid #1e90ff"" : """";" & vbCrLf &
+            "            }" & vbCrLf &
             "        }" & vbCrLf &
             vbCrLf &
             "        function mobileAccessClicked() {" & vbCrLf &

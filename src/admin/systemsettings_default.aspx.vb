@@ -25,6 +25,14 @@ Partial Public Class admin_systemsettings_default
     Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
     ''' <summary>
+    ''' The page's own path, from which its "~/" addresses resolve; the host maps the request to the
+    ''' compiled class directly, so no page parser sets it.
+    ''' </summary>
+    Public Sub New()
+        AppRelativeVirtualPath = "~/admin/systemsettings_default.aspx"
+    End Sub
+
+    ''' <summary>
     ''' Mono's writer indents nested tags with tabs, and inside a text area the tabs become part of the
     ''' text that is posted back. The page renders without indentation, so each box posts what it showed.
     ''' </summary>

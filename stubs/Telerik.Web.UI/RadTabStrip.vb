@@ -64,10 +64,14 @@ Public Class RadTabStrip
         writer.AddAttribute(HtmlTextWriterAttribute.Value, SelectedIndex.ToString())
         writer.RenderBeginTag(HtmlTextWriterTag.Input)
         writer.RenderEndTag()
+        writer.AddStyleAttribute("list-style", "none")
+        writer.AddStyleAttribute(HtmlTextWriterStyle.Padding, "0")
         writer.RenderBeginTag(HtmlTextWriterTag.Ul)
         Dim pages = MultiPage
         For i = 0 To Tabs.Count - 1
             If i = SelectedIndex Then writer.AddAttribute(HtmlTextWriterAttribute.Class, "rtsSelected")
+            writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "inline-block")
+            writer.AddStyleAttribute(HtmlTextWriterStyle.MarginRight, "12px")
             writer.RenderBeginTag(HtmlTextWriterTag.Li)
             Dim view = If(pages Is Nothing, Nothing, pages.FindControl(Tabs(i).PageViewID))
             writer.AddAttribute(HtmlTextWriterAttribute.Href, "#")
