@@ -32,13 +32,17 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub PostBackWithNoChangeKeepsEveryValue()
+    Public Sub PostBackKeepsEveryValueMarkupIncluded()
         Dim form As New PageForm(host.Url)
         form.SetValue("InactivityTimeout", "25")
+        form.SetValue("PageTitle", "<b>Admin</b>")
+        form.SetValue("RadTabStrip1", "5")
         form.Check("ShowRecentActivityGridTo$1", True)
         Dim before = form.Fields.Where(Function(f) Not f.Key.StartsWith("__")).ToList()
         form.PostBack("HideInbuiltTemplates")
         Assert.Equal(HttpStatusCode.OK, form.Status)
         Assert.Equal(before, form.Fields.Where(Function(f) Not f.Key.StartsWith("__")).ToList())
+        Dim shown = form.Document.QuerySelectorAll("#RadMultiPage1 > div").Single(Function(v) Not If(v.GetAttribute("style"), "").Contains("display:none"))
+        Assert.Equal("BrandingPage", shown.Id)
     End Sub
 End Class
