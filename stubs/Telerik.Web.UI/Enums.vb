@@ -2,7 +2,6 @@
 ' without using them): own code, written from what the page calls.
 
 Public Enum RenderMode
-    Classic
     Lightweight
 End Enum
 

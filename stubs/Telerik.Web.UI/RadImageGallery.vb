@@ -55,6 +55,5 @@ Public Class ImageGalleryClientEvents
 End Class
 
 Public Enum ImageGalleryDisplayAreaMode
-    Image
     Thumbnails
 End Enum
