@@ -1257,32 +1257,6 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control400() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SHA1"
-        item.Value = "SHA1"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 94435, 67, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control401() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SHA256"
-        item.Value = "SHA256"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 94544, 71, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control399(ByVal __ctrl As RadComboBoxItemCollection)
-        __ctrl.Add(Me.__BuildControl__control400())
-        __ctrl.Add(Me.__BuildControl__control401())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlSAMLCertType() As RadComboBox
         Dim ctrl As New RadComboBox()
         SAMLCertType = ctrl
@@ -1290,7 +1264,7 @@ Partial Public Class admin_systemsettings_default_aspx
         ctrl.ID = "SAMLCertType"
         ctrl.Skin = "Metro"
         ctrl.Width = New Unit(145, UnitType.Pixel)
-        Me.__BuildControl__control399(ctrl.Items)
+        Me.__BuildControl__control417(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 94267, 450, False})
         Return ctrl
     End Function
@@ -1424,32 +1398,6 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control409() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SHA1"
-        item.Value = "SHA1"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 97095, 67, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control410() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SHA256"
-        item.Value = "SHA256"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 97204, 71, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control408(ByVal __ctrl As RadComboBoxItemCollection)
-        __ctrl.Add(Me.__BuildControl__control409())
-        __ctrl.Add(Me.__BuildControl__control410())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlHASAMLCertType() As RadComboBox
         Dim ctrl As New RadComboBox()
         HASAMLCertType = ctrl
@@ -1457,7 +1405,7 @@ Partial Public Class admin_systemsettings_default_aspx
         ctrl.ID = "HASAMLCertType"
         ctrl.Skin = "Metro"
         ctrl.Width = New Unit(145, UnitType.Pixel)
-        Me.__BuildControl__control408(ctrl.Items)
+        Me.__BuildControl__control417(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 96925, 452, False})
         Return ctrl
     End Function
