@@ -39,202 +39,12 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control306() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Forms Account Authentication"
-        item.Value = "19"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 77451, 89, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control307() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Email Temporary Pin Code"
-        item.Value = "2"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 77582, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control308() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AuthAnvil Authentication"
-        item.Value = "3"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 77708, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control309() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Google Authenticator"
-        item.Value = "4"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 77834, 80, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control310() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Duo Authentication"
-        item.Value = "5"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 77956, 78, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control311() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SafeNet Authentication"
-        item.Value = "6"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78076, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control312() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "One-Time Password"
-        item.Value = "7"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78200, 77, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control313() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "RADIUS Authentication"
-        item.Value = "8"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78319, 81, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control314() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SecurID Authentication"
-        item.Value = "9"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78442, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control315() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "YubiKey Authentication"
-        item.Value = "21"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78566, 83, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControl__control316() As RadComboBoxItem
         Dim item As New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "ScramblePad Authentication"
         item.Value = "23"
         Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78691, 87, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control317() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and Email Temporary Pin Code"
-        item.Value = "11"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78820, 92, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control318() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and AuthAnvil Authentication"
-        item.Value = "12"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 78954, 92, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control319() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and Google Authenticator"
-        item.Value = "13"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79088, 88, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control320() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and Duo Authentication"
-        item.Value = "14"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79218, 86, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control321() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and SafeNet Authentication"
-        item.Value = "15"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79346, 90, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control322() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and One-Time Password"
-        item.Value = "16"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79478, 85, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control323() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and RADIUS Authentication"
-        item.Value = "17"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79605, 89, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control324() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and SecurID Authentication"
-        item.Value = "18"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79736, 90, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control325() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AD and YubiKey Authentication"
-        item.Value = "22"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 79868, 90, False})
         Return item
     End Function
 
@@ -249,41 +59,31 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control327() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SAML2 Authentication"
-        item.Value = "20"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 80136, 81, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
     Private Sub __BuildControl__control303(ByVal __ctrl As RadComboBoxItemCollection)
         __ctrl.Add(Me.__BuildControl__control304())
         __ctrl.Add(Me.__BuildControl__control305())
-        __ctrl.Add(Me.__BuildControl__control306())
-        __ctrl.Add(Me.__BuildControl__control307())
-        __ctrl.Add(Me.__BuildControl__control308())
-        __ctrl.Add(Me.__BuildControl__control309())
-        __ctrl.Add(Me.__BuildControl__control310())
-        __ctrl.Add(Me.__BuildControl__control311())
-        __ctrl.Add(Me.__BuildControl__control312())
-        __ctrl.Add(Me.__BuildControl__control313())
-        __ctrl.Add(Me.__BuildControl__control314())
-        __ctrl.Add(Me.__BuildControl__control315())
+        __ctrl.Add(Me.__BuildControl__control766())
+        __ctrl.Add(Me.__BuildControl__control767())
+        __ctrl.Add(Me.__BuildControl__control768())
+        __ctrl.Add(Me.__BuildControl__control769())
+        __ctrl.Add(Me.__BuildControl__control770())
+        __ctrl.Add(Me.__BuildControl__control771())
+        __ctrl.Add(Me.__BuildControl__control772())
+        __ctrl.Add(Me.__BuildControl__control773())
+        __ctrl.Add(Me.__BuildControl__control774())
+        __ctrl.Add(Me.__BuildControl__control775())
         __ctrl.Add(Me.__BuildControl__control316())
-        __ctrl.Add(Me.__BuildControl__control317())
-        __ctrl.Add(Me.__BuildControl__control318())
-        __ctrl.Add(Me.__BuildControl__control319())
-        __ctrl.Add(Me.__BuildControl__control320())
-        __ctrl.Add(Me.__BuildControl__control321())
-        __ctrl.Add(Me.__BuildControl__control322())
-        __ctrl.Add(Me.__BuildControl__control323())
-        __ctrl.Add(Me.__BuildControl__control324())
-        __ctrl.Add(Me.__BuildControl__control325())
+        __ctrl.Add(Me.__BuildControl__control777())
+        __ctrl.Add(Me.__BuildControl__control778())
+        __ctrl.Add(Me.__BuildControl__control779())
+        __ctrl.Add(Me.__BuildControl__control780())
+        __ctrl.Add(Me.__BuildControl__control781())
+        __ctrl.Add(Me.__BuildControl__control782())
+        __ctrl.Add(Me.__BuildControl__control783())
+        __ctrl.Add(Me.__BuildControl__control784())
+        __ctrl.Add(Me.__BuildControl__control785())
         __ctrl.Add(Me.__BuildControl__control326())
-        __ctrl.Add(Me.__BuildControl__control327())
+        __ctrl.Add(Me.__BuildControl__control786())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -651,151 +451,21 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control358() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Manual AD Authentication"
-        item.Value = "1"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85274, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control359() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Forms Account Authentication"
-        item.Value = "19"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85400, 89, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control360() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Email Temporary Pin Code"
-        item.Value = "2"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85531, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control361() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AuthAnvil Authentication"
-        item.Value = "3"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85657, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control362() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Google Authenticator"
-        item.Value = "4"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85783, 80, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control363() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Duo Authentication"
-        item.Value = "5"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 85905, 78, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control364() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SafeNet Authentication"
-        item.Value = "6"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86025, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control365() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "One-Time Password"
-        item.Value = "7"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86149, 77, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control366() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "RADIUS Authentication"
-        item.Value = "8"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86268, 81, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control367() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SecurID Authentication"
-        item.Value = "9"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86391, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control368() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "YubiKey Authentication"
-        item.Value = "21"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86515, 83, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control369() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "ScramblePad Authentication"
-        item.Value = "23"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86640, 87, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control370() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SAML2 Authentication"
-        item.Value = "20"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 86769, 81, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
     Private Sub __BuildControl__control356(ByVal __ctrl As RadComboBoxItemCollection)
         __ctrl.Add(Me.__BuildControl__control357())
-        __ctrl.Add(Me.__BuildControl__control358())
-        __ctrl.Add(Me.__BuildControl__control359())
-        __ctrl.Add(Me.__BuildControl__control360())
-        __ctrl.Add(Me.__BuildControl__control361())
-        __ctrl.Add(Me.__BuildControl__control362())
-        __ctrl.Add(Me.__BuildControl__control363())
-        __ctrl.Add(Me.__BuildControl__control364())
-        __ctrl.Add(Me.__BuildControl__control365())
-        __ctrl.Add(Me.__BuildControl__control366())
-        __ctrl.Add(Me.__BuildControl__control367())
-        __ctrl.Add(Me.__BuildControl__control368())
-        __ctrl.Add(Me.__BuildControl__control369())
-        __ctrl.Add(Me.__BuildControl__control370())
+        __ctrl.Add(Me.__BuildControl__control305())
+        __ctrl.Add(Me.__BuildControl__control766())
+        __ctrl.Add(Me.__BuildControl__control767())
+        __ctrl.Add(Me.__BuildControl__control768())
+        __ctrl.Add(Me.__BuildControl__control769())
+        __ctrl.Add(Me.__BuildControl__control770())
+        __ctrl.Add(Me.__BuildControl__control771())
+        __ctrl.Add(Me.__BuildControl__control772())
+        __ctrl.Add(Me.__BuildControl__control773())
+        __ctrl.Add(Me.__BuildControl__control774())
+        __ctrl.Add(Me.__BuildControl__control775())
+        __ctrl.Add(Me.__BuildControl__control316())
+        __ctrl.Add(Me.__BuildControl__control786())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -1084,128 +754,18 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control386() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "None"
-        item.Value = "-1"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92367, 65, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control387() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Email Temporary Pin Code"
-        item.Value = "2"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92474, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control388() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "AuthAnvil Authentication"
-        item.Value = "3"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92600, 84, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control389() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Google Authenticator"
-        item.Value = "4"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92726, 80, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control390() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "Duo Authentication"
-        item.Value = "5"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92848, 78, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control391() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SafeNet Authentication"
-        item.Value = "6"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 92968, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control392() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "One-Time Password"
-        item.Value = "7"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 93092, 77, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control393() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "RADIUS Authentication"
-        item.Value = "8"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 93211, 81, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control394() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "SecurID Authentication"
-        item.Value = "9"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 93334, 82, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control395() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "YubiKey Authentication"
-        item.Value = "21"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 93458, 83, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control396() As RadComboBoxItem
-        Dim item As New RadComboBoxItem()
-        item.ApplyStyleSheetSkin(Me)
-        item.Text = "ScramblePad Authentication"
-        item.Value = "23"
-        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 93583, 87, False})
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
     Private Sub __BuildControl__control385(ByVal __ctrl As RadComboBoxItemCollection)
-        __ctrl.Add(Me.__BuildControl__control386())
-        __ctrl.Add(Me.__BuildControl__control387())
-        __ctrl.Add(Me.__BuildControl__control388())
-        __ctrl.Add(Me.__BuildControl__control389())
-        __ctrl.Add(Me.__BuildControl__control390())
-        __ctrl.Add(Me.__BuildControl__control391())
-        __ctrl.Add(Me.__BuildControl__control392())
-        __ctrl.Add(Me.__BuildControl__control393())
-        __ctrl.Add(Me.__BuildControl__control394())
-        __ctrl.Add(Me.__BuildControl__control395())
-        __ctrl.Add(Me.__BuildControl__control396())
+        __ctrl.Add(Me.__BuildControl__control357())
+        __ctrl.Add(Me.__BuildControl__control767())
+        __ctrl.Add(Me.__BuildControl__control768())
+        __ctrl.Add(Me.__BuildControl__control769())
+        __ctrl.Add(Me.__BuildControl__control770())
+        __ctrl.Add(Me.__BuildControl__control771())
+        __ctrl.Add(Me.__BuildControl__control772())
+        __ctrl.Add(Me.__BuildControl__control773())
+        __ctrl.Add(Me.__BuildControl__control774())
+        __ctrl.Add(Me.__BuildControl__control775())
+        __ctrl.Add(Me.__BuildControl__control316())
     End Sub
 
     <DebuggerNonUserCode()>
