@@ -112,36 +112,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control330() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Selected = True
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control331() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control329(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control330())
-        __ctrl.Add(Me.__BuildControl__control331())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlAutoPopManualUserID() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         AutoPopManualUserID = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AutoPopManualUserID"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control329(ctrl.Items)
+        Me.__BuildControl__control808(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 80570, 328, False})
         Return ctrl
     End Function
@@ -156,36 +133,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control334() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control335() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Selected = True
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control333(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control334())
-        __ctrl.Add(Me.__BuildControl__control335())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlShowDomainsLoginScreens() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         ShowDomainsLoginScreens = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ShowDomainsLoginScreens"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control333(ctrl.Items)
+        Me.__BuildControl__control1027(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 81107, 332, False})
         Return ctrl
     End Function
@@ -200,36 +154,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control338() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control339() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Selected = True
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control337(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control338())
-        __ctrl.Add(Me.__BuildControl__control339())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlTwoStepADAuthentication() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         TwoStepADAuthentication = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "TwoStepADAuthentication"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control337(ctrl.Items)
+        Me.__BuildControl__control1027(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 81650, 332, False})
         Return ctrl
     End Function
@@ -244,36 +175,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control342() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control343() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Selected = True
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control341(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control342())
-        __ctrl.Add(Me.__BuildControl__control343())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlAuthDisableADUserID() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         AuthDisableADUserID = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AuthDisableADUserID"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control341(ctrl.Items)
+        Me.__BuildControl__control1027(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 82194, 328, False})
         Return ctrl
     End Function
@@ -288,36 +196,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control346() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control347() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Selected = True
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control345(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control346())
-        __ctrl.Add(Me.__BuildControl__control347())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlDisableFormsPasswordResets() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         DisableFormsPasswordResets = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "DisableFormsPasswordResets"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control345(ctrl.Items)
+        Me.__BuildControl__control1027(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 82734, 335, False})
         Return ctrl
     End Function
@@ -332,36 +217,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control350() As ListItem
-        Dim item As New ListItem()
-        item.Value = "True"
-        item.Text = "Yes"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control351() As ListItem
-        Dim item As New ListItem()
-        item.Value = "False"
-        item.Selected = True
-        item.Text = "No"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control349(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control350())
-        __ctrl.Add(Me.__BuildControl__control351())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlHide2FASecrets() As RadioButtonList
         Dim ctrl As New RadioButtonList()
         Hide2FASecrets = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Hide2FASecrets"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
-        Me.__BuildControl__control349(ctrl.Items)
+        Me.__BuildControl__control1027(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 83271, 323, False})
         Return ctrl
     End Function

@@ -52,28 +52,6 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control986() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control987() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control985(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control986())
-        __ctrl.Add(Me.__BuildControl__control987())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlHideInbuiltTemplates() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.HideInbuiltTemplates = __ctrl
@@ -81,7 +59,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ID = "HideInbuiltTemplates"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
         __ctrl.AutoPostBack = True
-        Me.__BuildControl__control985(__ctrl.Items)
+        Me.__BuildControl__control1092(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 206774, 318, False})
         Return __ctrl
     End Function
@@ -304,35 +282,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1010() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1011() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1009(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1010())
-        __ctrl.Add(Me.__BuildControl__control1011())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAutoSelectLinkTemplate() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.AutoSelectLinkTemplate = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "AutoSelectLinkTemplate"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1009(__ctrl.Items)
+        Me.__BuildControl__control1092(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 210480, 299, False})
         Return __ctrl
     End Function
@@ -345,35 +301,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1014() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1015() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1013(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1014())
-        __ctrl.Add(Me.__BuildControl__control1015())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAllowUnlinkingTemplate() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.AllowUnlinkingTemplate = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "AllowUnlinkingTemplate"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1013(__ctrl.Items)
+        Me.__BuildControl__control1092(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 211039, 300, False})
         Return __ctrl
     End Function

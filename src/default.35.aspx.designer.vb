@@ -97,35 +97,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1202() As ListItem
-        Dim item As New ListItem()
-        item.Text = "Yes"
-        item.Value = "True"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1203() As ListItem
-        Dim item As New ListItem()
-        item.Text = "No"
-        item.Value = "False"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control1201(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(__BuildControl__control1202())
-        __ctrl.Add(__BuildControl__control1203())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlSelfDestructForcePassphrase() As RadioButtonList
         Dim list As New RadioButtonList()
         SelfDestructForcePassphrase = list
         list.ApplyStyleSheetSkin(Me)
         list.ID = "SelfDestructForcePassphrase"
         list.RepeatDirection = RepeatDirection.Horizontal
-        __BuildControl__control1201(list.Items)
+        __BuildControl__control708(list.Items)
         Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 254684, 307, False})
         Return list
     End Function
@@ -142,35 +120,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1206() As ListItem
-        Dim item As New ListItem()
-        item.Text = "Yes"
-        item.Value = "True"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1207() As ListItem
-        Dim item As New ListItem()
-        item.Text = "No"
-        item.Value = "False"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control1205(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(__BuildControl__control1206())
-        __ctrl.Add(__BuildControl__control1207())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlSelfDestructSeePhassphrase() As RadioButtonList
         Dim list As New RadioButtonList()
         SelfDestructSeePhassphrase = list
         list.ApplyStyleSheetSkin(Me)
         list.ID = "SelfDestructSeePhassphrase"
         list.RepeatDirection = RepeatDirection.Horizontal
-        __BuildControl__control1205(list.Items)
+        __BuildControl__control708(list.Items)
         Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 255207, 306, False})
         Return list
     End Function
@@ -187,35 +143,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1210() As ListItem
-        Dim item As New ListItem()
-        item.Text = "Yes"
-        item.Value = "True"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Function __BuildControl__control1211() As ListItem
-        Dim item As New ListItem()
-        item.Text = "No"
-        item.Value = "False"
-        Return item
-    End Function
-
-    <DebuggerNonUserCode()>
-    Private Sub __BuildControl__control1209(ByVal __ctrl As ListItemCollection)
-        __ctrl.Add(__BuildControl__control1210())
-        __ctrl.Add(__BuildControl__control1211())
-    End Sub
-
-    <DebuggerNonUserCode()>
     Private Function __BuildControlAllowSelfDestructViaAPI() As RadioButtonList
         Dim list As New RadioButtonList()
         AllowSelfDestructViaAPI = list
         list.ApplyStyleSheetSkin(Me)
         list.ID = "AllowSelfDestructViaAPI"
         list.RepeatDirection = RepeatDirection.Horizontal
-        __BuildControl__control1209(list.Items)
+        __BuildControl__control708(list.Items)
         Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 255691, 303, False})
         Return list
     End Function
