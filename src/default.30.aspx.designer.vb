@@ -95,6 +95,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
     Public Overrides Function GetTypeHashCode() As Integer
         Return 1748212134
     End Function

@@ -34,8 +34,10 @@ Public Class SettingsTests
         Assert.Equal({"ShowRecentActivityGridTo$1", "ShowRecentActivityGridTo$3"},
                      reopened.Fields.Where(Function(f) f.Key.StartsWith("ShowRecentActivityGridTo$")).Select(Function(f) f.Key))
         Assert.Equal("1,3", StoredValue("ShowRecentActivityGridTo"))
-        Dim locales = reopened.Document.QuerySelectorAll("select[name=LocaleComboBox] option").Select(Function(o) o.TextContent.Trim()).ToList()
+        Dim options = reopened.Document.QuerySelectorAll("select[name=LocaleComboBox] option")
+        Dim locales = options.Select(Function(o) o.TextContent.Trim()).ToList()
         Assert.Equal(locales.OrderBy(Function(t) t, StringComparer.OrdinalIgnoreCase), locales)
+        Assert.Equal(options.Length, options.Select(Function(o) o.GetAttribute("value")).Distinct().Count())
     End Sub
 
     <Fact>
