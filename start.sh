@@ -20,7 +20,9 @@ sed -e "s|@PORT@|$PORT|g" -e "s|@FASTCGI_PORT@|$FASTCGI_PORT|g" -e "s|@RUN@|$RUN
 fastcgi-mono-server4 /applications=/:"$WEBROOT/" /socket=tcp:127.0.0.1:"$FASTCGI_PORT" \
     > "$RUN/mono.log" 2>&1 < /dev/null &
 echo $! > "$RUN/mono.pid"
-nginx -c "$RUN/nginx.conf" -p "$RUN" -e "$RUN/nginx-error.log"
+# Started by root, nginx runs its workers as nobody, who may not enter an owner-only clone.
+NGINX_USER=""; if [ "$(id -u)" = 0 ]; then NGINX_USER="user root root;"; fi
+nginx -c "$RUN/nginx.conf" -p "$RUN" -e "$RUN/nginx-error.log" ${NGINX_USER:+-g "$NGINX_USER"}
 
 URL="http://127.0.0.1:$PORT/admin/systemsettings_default.aspx"
 for _ in $(seq 1 120); do

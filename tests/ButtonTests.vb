@@ -55,8 +55,8 @@ Public Class ButtonTests
         form.SetValue("UseMailboxtoSend", "False")
         form.SetValue("MB_SMTPAddress", "admin@example.org")
         form.PostBack("TestButton")
+        listener.Stop() ' a postback that sent nothing ends the wait with an error
         Dim mail = received.Result
-        listener.Stop()
         Assert.Contains("MAIL FROM:<admin@example.org>", mail)
         Assert.Contains("Subject: Test Email", mail)
         Assert.Contains("A test email was sent to admin@example.org.", form.Html)
