@@ -10,36 +10,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control982() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Selected = True
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control983() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control981(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control982())
-        __ctrl.Add(Me.__BuildControl__control983())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAddCreatorToTemplatePermissions() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.AddCreatorToTemplatePermissions = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "AddCreatorToTemplatePermissions"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control981(__ctrl.Items)
+        Me.__BuildControl__control808(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 206258, 324, False})
         Return __ctrl
     End Function
@@ -156,36 +133,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control998() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Selected = True
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control999() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control997(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control998())
-        __ctrl.Add(Me.__BuildControl__control999())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAllowImageChangeLinkingTemplate() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.AllowImageChangeLinkingTemplate = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "AllowImageChangeLinkingTemplate"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control997(__ctrl.Items)
+        Me.__BuildControl__control808(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 208511, 324, False})
         Return __ctrl
     End Function
@@ -198,36 +152,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1002() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1003() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Selected = True
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1001(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1002())
-        __ctrl.Add(Me.__BuildControl__control1003())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlOverrideNewSharedPasswordListSettings() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.OverrideNewSharedPasswordListSettings = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "OverrideNewSharedPasswordListSettings"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1001(__ctrl.Items)
+        Me.__BuildControl__control450(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 209260, 330, False})
         Return __ctrl
     End Function
@@ -240,36 +171,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1006() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1007() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Selected = True
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1005(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1006())
-        __ctrl.Add(Me.__BuildControl__control1007())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlOverrideNewPrivatePasswordListSettings() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.OverrideNewPrivatePasswordListSettings = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "OverrideNewPrivatePasswordListSettings"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1005(__ctrl.Items)
+        Me.__BuildControl__control450(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 209891, 331, False})
         Return __ctrl
     End Function
@@ -340,36 +248,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1019() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1020() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Selected = True
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1018(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1019())
-        __ctrl.Add(Me.__BuildControl__control1020())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlCopyMoveForViewAccess() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.CopyMoveForViewAccess = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "CopyMoveForViewAccess"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1018(__ctrl.Items)
+        Me.__BuildControl__control450(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 211793, 314, False})
         Return __ctrl
     End Function
@@ -382,26 +267,8 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1023() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1024() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Selected = True
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control1022(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1023())
-        __ctrl.Add(Me.__BuildControl__control1024())
+        Me.__BuildControl__control450(__ctrl)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
@@ -435,17 +302,6 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1068() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "All Security Administrators"
-        __ctrl.ImageUrl = "~/images/black-thumbs-up-16.png"
-        __ctrl.Value = "1"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 220629, 133, False})
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control1069() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -459,7 +315,7 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control1066(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
         __ctrl.Add(Me.__BuildControl__control1067())
-        __ctrl.Add(Me.__BuildControl__control1068())
+        __ctrl.Add(Me.__BuildControl__control644())
         __ctrl.Add(Me.__BuildControl__control1069())
     End Sub
 
@@ -485,31 +341,9 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1072() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "All Security Administrators"
-        __ctrl.ImageUrl = "~/images/black-thumbs-up-16.png"
-        __ctrl.Value = "1"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 221374, 133, False})
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1073() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem = New Global.Telerik.Web.UI.RadComboBoxItem()
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Password Lists"
-        __ctrl.ImageUrl = "~/images/black-password-lists-16.png"
-        __ctrl.Value = "PL"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 221534, 127, False})
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control1071(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1072())
-        __ctrl.Add(Me.__BuildControl__control1073())
+        __ctrl.Add(Me.__BuildControl__control644())
+        __ctrl.Add(Me.__BuildControl__control1069())
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
@@ -648,36 +482,13 @@ Partial Public Class admin_systemsettings_default_aspx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1079() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Selected = True
-        __ctrl.Value = "True"
-        __ctrl.Text = "Yes"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Function __BuildControl__control1080() As Global.System.Web.UI.WebControls.ListItem
-        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
-        __ctrl.Value = "False"
-        __ctrl.Text = "No"
-        Return __ctrl
-    End Function
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-    Private Sub __BuildControl__control1078(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
-        __ctrl.Add(Me.__BuildControl__control1079())
-        __ctrl.Add(Me.__BuildControl__control1080())
-    End Sub
-
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlSyncLinkedPasswordDeleteStatus() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         Me.SyncLinkedPasswordDeleteStatus = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SyncLinkedPasswordDeleteStatus"
         __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
-        Me.__BuildControl__control1078(__ctrl.Items)
+        Me.__BuildControl__control808(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 222709, 316, False})
         Return __ctrl
     End Function
