@@ -73,5 +73,8 @@ Public Class SettingsTests
         Assert.Equal("", reopened.Value("ProxyPassword"))
         reopened.PostBack("SaveButton")
         Assert.Equal("first-secret", StoredValue("ProxyPassword"))
+        Using client As New HttpClient()
+            Assert.Equal(Net.HttpStatusCode.NotFound, client.GetAsync(New Uri(New Uri(host.Url), "/App_Data/SystemSettings.xml")).Result.StatusCode)
+        End Using
     End Sub
 End Class
