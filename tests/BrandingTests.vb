@@ -13,13 +13,17 @@ Public Class BrandingTests
         Return form.Document.GetElementById(id).GetAttribute("src")
     End Function
 
+    ''' <summary>The dialog logo comes with a Save that a validator refuses; the next Save keeps it.</summary>
     <Fact>
     Public Sub UploadedLogoShowsAfterSaveAndRestoreBringsTheDefaultBack()
         Dim form = OpenValidForm(host)
         form.AttachFile("AsyncUpload2", "dialog.png", Png)
-        form.AttachFile("AsyncUpload3", "mobile.png", Png)
         form.SetValue("HiddenDialogLogoFileName", "dialog.png")
         form.SetValue("DialogLogoChanged", "True")
+        form.SetValue("InactivityTimeout", "")
+        form.PostBack("SaveButton")
+        form.SetValue("InactivityTimeout", "45")
+        form.AttachFile("AsyncUpload3", "mobile.png", Png)
         form.PostBack("SaveButton")
         Assert.True(File.Exists(Path.Combine(host.WebRoot, "images", "logos", "dialog.png")))
         Assert.True(File.Exists(Path.Combine(host.WebRoot, "mobile", "images", "mobile.png")))

@@ -157,6 +157,10 @@ Partial Public Class admin_systemsettings_default
         For Each image In BrandingImages()
             If image.Upload.UploadedFiles.Count > 0 Then
                 image.FileName.Text = image.Upload.TargetFolder & image.Upload.UploadedFiles(0).FileName
+            ElseIf image.Changed.Text = Boolean.TrueString AndAlso image.FileName.Text <> "" AndAlso
+                    IO.File.Exists(MapPath(image.Upload.TargetFolder & IO.Path.GetFileName(image.FileName.Text))) Then
+                ' The chosen file came with an earlier postback (a Save that a validator refused).
+                image.FileName.Text = image.Upload.TargetFolder & IO.Path.GetFileName(image.FileName.Text)
             ElseIf Not (image.Changed.Text = Boolean.TrueString AndAlso image.FileName.Text = "") Then
                 Dim kept As String = Nothing
                 image.FileName.Text = If(Stored.TryGetValue(image.FileName.ID, kept), kept, "")
