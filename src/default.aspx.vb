@@ -358,8 +358,8 @@ Partial Public Class admin_systemsettings_default_aspx
 
     ''' <summary>
     ''' Size-limit items keep Value in kilobytes even when Text says MB. For example, "1.5 MB" is
-    ''' 1.5 × 1024 = 1536, and "3.0 MB" is 3 × 1024 = 3072. Each item is 256 KB above the one
-    ''' before.
+    ''' 1.5 × 1024 = 1536, and "3.0 MB" is 3 × 1024 = 3072. The items step by 256 KB up to 1.0 MB,
+    ''' then by 512 KB.
     ''' </summary>
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control694() As RadComboBoxItem
