@@ -19,10 +19,12 @@ sed -e "s|@PORT@|$PORT|g" -e "s|@FASTCGI_PORT@|$FASTCGI_PORT|g" -e "s|@RUN@|$RUN
     host/nginx.conf > "$RUN/nginx.conf"
 fastcgi-mono-server4 /applications=/:"$WEBROOT/" /socket=tcp:127.0.0.1:"$FASTCGI_PORT" \
     > "$RUN/mono.log" 2>&1 < /dev/null &
-echo $! > "$RUN/mono.pid"
+MONO_PID=$!
 # Started by root, nginx runs its workers as nobody, who may not enter an owner-only clone.
 NGINX_USER=""; if [ "$(id -u)" = 0 ]; then NGINX_USER="user root root;"; fi
-nginx -c "$RUN/nginx.conf" -p "$RUN" -e "$RUN/nginx-error.log" ${NGINX_USER:+-g "$NGINX_USER"}
+# When the port is taken (e.g. by an earlier start), the new server goes and the earlier one's pid file stays.
+nginx -c "$RUN/nginx.conf" -p "$RUN" -e "$RUN/nginx-error.log" ${NGINX_USER:+-g "$NGINX_USER"} || { kill "$MONO_PID"; exit 1; }
+echo "$MONO_PID" > "$RUN/mono.pid"
 
 URL="http://127.0.0.1:$PORT/admin/systemsettings_default.aspx"
 for _ in $(seq 1 120); do

@@ -30,7 +30,7 @@ Public Class HostFixture
         End Get
     End Property
 
-    Private Function Script(name As String) As String
+    Public Function Script(name As String) As String
         Dim info As New ProcessStartInfo("bash", Path.Combine(Root, name)) With {
             .RedirectStandardOutput = True, .UseShellExecute = False}
         info.Environment("PORT") = port.ToString()

@@ -32,6 +32,15 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub StartingAgainOnTheSamePortFailsAndLeavesTheRunningPageToStop()
+        Dim pidFile = IO.Path.Combine(host.Root, ".run", New Uri(host.Url).Port.ToString(), "mono.pid")
+        Dim running = IO.File.ReadAllText(pidFile)
+        Assert.Throws(Of InvalidOperationException)(Function() host.Script("start.sh"))
+        Assert.Equal(running, IO.File.ReadAllText(pidFile))
+        Assert.Equal(HttpStatusCode.OK, New PageForm(host.Url).Status)
+    End Sub
+
+    <Fact>
     Public Sub PostBackKeepsEveryValueMarkupIncluded()
         Dim form As New PageForm(host.Url)
         form.SetValue("InactivityTimeout", "25")
