@@ -155,12 +155,12 @@ Partial Public Class admin_systemsettings_default
             Return False
         End If
         For Each image In BrandingImages()
+            Dim chosen = image.Upload.TargetFolder & IO.Path.GetFileName(image.FileName.Text)
             If image.Upload.UploadedFiles.Count > 0 Then
                 image.FileName.Text = image.Upload.TargetFolder & image.Upload.UploadedFiles(0).FileName
-            ElseIf image.Changed.Text = Boolean.TrueString AndAlso image.FileName.Text <> "" AndAlso
-                    IO.File.Exists(MapPath(image.Upload.TargetFolder & IO.Path.GetFileName(image.FileName.Text))) Then
+            ElseIf image.Changed.Text = Boolean.TrueString AndAlso image.FileName.Text <> "" AndAlso IO.File.Exists(MapPath(chosen)) Then
                 ' The chosen file came with an earlier postback (a Save that a validator refused).
-                image.FileName.Text = image.Upload.TargetFolder & IO.Path.GetFileName(image.FileName.Text)
+                image.FileName.Text = chosen
             ElseIf Not (image.Changed.Text = Boolean.TrueString AndAlso image.FileName.Text = "") Then
                 Dim kept As String = Nothing
                 image.FileName.Text = If(Stored.TryGetValue(image.FileName.ID, kept), kept, "")
