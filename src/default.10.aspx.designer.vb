@@ -93,8 +93,8 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control706() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <br /><br />" & _
-                "                                          " & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & _
+                "                                          " & vbCrLf & vbCrLf & _
                 "                    <strong>Use regular expressions when matching 'Bad Passwords':</strong>&nbsp;")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 168474, 179, True)
         Return __ctrl
@@ -118,7 +118,7 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control707() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("<br />" & ChrW(13) & ChrW(10) & "                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 168849, 28, True)
         Return __ctrl
     End Function
@@ -166,9 +166,9 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control711() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <br /><br />" & ChrW(13) & ChrW(10) & _
-                ChrW(13) & ChrW(10) & "                    <strong>In the Passwords Navigation Tree, sort alphabetically by:</" & _
-                "strong>&nbsp;<br />" & ChrW(13) & ChrW(10) & "                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & _
+                vbCrLf & "                    <strong>In the Passwords Navigation Tree, sort alphabetically by:</" & _
+                "strong>&nbsp;<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 169162, 168, True)
         Return __ctrl
     End Function
@@ -216,10 +216,10 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control715() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <br /><br />" & ChrW(13) & ChrW(10) & _
-                "                                        " & "                                   " & ChrW(13) & ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & _
+                "                                        " & "                                   " & vbCrLf & _
                 "                    <strong>When displaying URL columns in grids, display the URL valu" & _
-                "e as a:</strong><br />" & ChrW(13) & ChrW(10) & "                    ")
+                "e as a:</strong><br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 169707, 245, True)
         Return __ctrl
     End Function
@@ -267,9 +267,9 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control719() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <br /><br />     " & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />     " & vbCrLf & vbCrLf & _
                 "                    <strong>Allow documents to be uploaded into Passwordstate:</s" & _
-                "trong><br />" & ChrW(13) & ChrW(10) & "                    ")
+                "trong><br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 170252, 160, True)
         Return __ctrl
     End Function
@@ -317,10 +317,10 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control723() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <br /><br />" & ChrW(13) & ChrW(10) & _
-                ChrW(13) & ChrW(10) & "                     <strong>On the screen Administration -" & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & _
+                vbCrLf & "                     <strong>On the screen Administration -" & _
                 "> Privileged Account Credentials, hide the value of the password field when edit" & _
-                "ing details for a Privileged Account Credential:</strong><br />" & ChrW(13) & ChrW(10) & "                        ")
+                "ing details for a Privileged Account Credential:</strong><br />" & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 170683, 268, True)
         Return __ctrl
     End Function
@@ -368,10 +368,10 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control727() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                        " & ChrW(13) & ChrW(10) & "                        <br /><br />" & _
-                ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <strong>On the screen Administration -> " & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        " & vbCrLf & "                        <br /><br />" & _
+                vbCrLf & vbCrLf & "                    <strong>On the screen Administration -> " & _
                 "Privileged Account Credentials, only allow the user to manage credentials they ha" & _
-                "ve been explicitly given access to:</strong><br />" & ChrW(13) & ChrW(10) & "                        ")
+                "ve been explicitly given access to:</strong><br />" & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 171244, 301, True)
         Return __ctrl
     End Function
@@ -419,9 +419,9 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control731() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                        " & ChrW(13) & ChrW(10) & "                        <br /><br />" & _
-                ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                    <strong>Purge Discovery Job History older that (x) days:</strong>&n" & _
-                "bsp;<br />" & ChrW(13) & ChrW(10) & "                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        " & vbCrLf & "                        <br /><br />" & _
+                vbCrLf & vbCrLf & "                    <strong>Purge Discovery Job History older that (x) days:</strong>&n" & _
+                "bsp;<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 171838, 203, True)
         Return __ctrl
     End Function
@@ -442,9 +442,9 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control732() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(ChrW(13) & ChrW(10) & "                                           " & ChrW(13) & ChrW(10) & "                    <br /><br />" & _
-                ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & "                     <strong>Limit the size of documents which c" & _
-                "an be uploaded to:</strong><br />" & ChrW(13) & ChrW(10) & "                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                           " & vbCrLf & "                    <br /><br />" & _
+                vbCrLf & vbCrLf & "                     <strong>Limit the size of documents which c" & _
+                "an be uploaded to:</strong><br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 172138, 202, True)
         Return __ctrl
     End Function

@@ -260,8 +260,8 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control787() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <strong>Please select" &
-            " the Theme you would like to use with the Mobile Client:</strong>&nbsp;<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & vbCrLf & "                         <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>Please select" &
+            " the Theme you would like to use with the Mobile Client:</strong>&nbsp;<br />" & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179096, 195, CType(True,Boolean)})
         Return __ctrl
     End Function
@@ -357,9 +357,9 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control794() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <strong>The Mobile Acc" &
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & "" & vbCrLf & "                    <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>The Mobile Acc" &
             "ess Pin Number for user authentication must be a minimum length of:</strong>&nbsp" &
-            ";<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        ")
+            ";<br />" & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180177, 202, CType(True,Boolean)})
         Return __ctrl
     End Function
@@ -483,8 +483,8 @@ Partial Public Class admin_systemsettings_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control803() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <strong>The Inactivity" &
-            " Timeout for Mobile Access is (mins):</strong>&nbsp;<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & "" & vbCrLf & "                    <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>The Inactivity" &
+            " Timeout for Mobile Access is (mins):</strong>&nbsp;<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 181161, 168, CType(True,Boolean)})
         Return __ctrl
     End Function

@@ -24,7 +24,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <div style=""padding-left: 10px; padding-right: 15px; padding-top: 3px; float: left;""><=</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
+        __ctrl.Text = "" & vbCrLf & "                                        </div>" & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td valign=""top"">" & vbCrLf & "                                        <div style=""padding-left: 10px; padding-right: 15px; padding-top: 3px; float: left;""><=</div>" & vbCrLf & "                                        "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 236129, 323, True})
         Return __ctrl
     End Function
@@ -51,7 +51,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <div style=""padding-top: 3px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Hide in "
+        __ctrl.Text = "" & vbCrLf & "                                        <br />" & vbCrLf & "                                        <div style=""padding-top: 3px;"">" & vbCrLf & "                                            Hide in "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 236555, 175, True})
         Return __ctrl
     End Function
@@ -78,7 +78,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <div style=""padding-left: 10px; padding-right: 15px; padding-top: 3px; float: left;"">>=</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
+        __ctrl.Text = "" & vbCrLf & "                                        </div>" & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td valign=""top"">" & vbCrLf & "                                        <div style=""padding-left: 10px; padding-right: 15px; padding-top: 3px; float: left;"">>=</div>" & vbCrLf & "                                        "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 236828, 323, True})
         Return __ctrl
     End Function
@@ -105,7 +105,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <div style=""padding-top: 3px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Hide in "
+        __ctrl.Text = "" & vbCrLf & "                                        <br />" & vbCrLf & "                                        <div style=""padding-top: 3px;"">" & vbCrLf & "                                            Hide in "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 237254, 175, True})
         Return __ctrl
     End Function
@@ -132,7 +132,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "
+        __ctrl.Text = "" & vbCrLf & "                                        </div>" & vbCrLf & "                                    </td>" & vbCrLf & "                                </tr>" & vbCrLf & "                            </table>" & vbCrLf & "                        "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 237527, 194, True})
         Return __ctrl
     End Function
@@ -211,7 +211,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 "
+        __ctrl.Text = "" & vbCrLf & "                    </div>" & vbCrLf & vbCrLf & "                 "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 237727, 49, True})
         Return __ctrl
     End Function
@@ -418,7 +418,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <!-- End of Password Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 <!-- Beginning of Password Reset Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "
+        __ctrl.Text = "" & vbCrLf & "                <!-- End of Password Options Tab -->" & vbCrLf & "                " & vbCrLf & "                 <!-- Beginning of Password Reset Options Tab -->" & vbCrLf & "                "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 237798, 157, True})
         Return __ctrl
     End Function
@@ -428,7 +428,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    Please specify appropriate settings for resetting passwords in Active Directory, and also who is allowed to check/uncheck the 'Password Reset' option for Password Lists." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <legend class=""title"">Active Directory Accounts</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            Specify various settings below for updating Active Directory passwords, and Password Reset Tasks." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>When resetting passwords for Active Directory accounts, validate the passwords match before allowing a password to be changed:</strong>&nbsp;<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        __ctrl.Text = "" & vbCrLf & "                    <div style=""padding: 10px;"">" & vbCrLf & "                    <br />" & vbCrLf & "                    Please specify appropriate settings for resetting passwords in Active Directory, and also who is allowed to check/uncheck the 'Password Reset' option for Password Lists." & vbCrLf & "                    <br /><br />" & vbCrLf & "" & vbCrLf & "                        <fieldset style=""height: 100%;"">" & vbCrLf & "                            <legend class=""title"">Active Directory Accounts</legend>" & vbCrLf & "                             <div style=""padding: 10px;"">" & vbCrLf & "                            Specify various settings below for updating Active Directory passwords, and Password Reset Tasks." & vbCrLf & "                            <br /><br />" & vbCrLf & "                            <strong>When resetting passwords for Active Directory accounts, validate the passwords match before allowing a password to be changed:</strong>&nbsp;<br />" & vbCrLf & "                            "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 238014, 892, True})
         Return __ctrl
     End Function
@@ -489,7 +489,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>Enable the Password List setting of 'Show Active Directory Actions for Passwords which are enabled for Reset':</strong>&nbsp;<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        __ctrl.Text = "" & vbCrLf & vbCrLf & "                            <br />" & vbCrLf & vbCrLf & "                            <strong>Enable the Password List setting of 'Show Active Directory Actions for Passwords which are enabled for Reset':</strong>&nbsp;<br />" & vbCrLf & "                            "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 239228, 239, True})
         Return __ctrl
     End Function
@@ -550,7 +550,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                  <strong>Purge any failed Password Reset data after the following number of days (this is separate data to normal auditing or password history data) :</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 "
+        __ctrl.Text = "" & vbCrLf & vbCrLf & "                                <br />" & vbCrLf & "                                 " & vbCrLf & "                                  <strong>Purge any failed Password Reset data after the following number of days (this is separate data to normal auditing or password history data) :</strong>" & vbCrLf & "                                 <br />" & vbCrLf & "                                 "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 239778, 347, True})
         Return __ctrl
     End Function
@@ -576,7 +576,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = " days(s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <br />                               " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                  <strong>After an Active Directory account password is updated, wait for the following time period before starting any associated Password Reset Tasks (Dependencies):</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 "
+        __ctrl.Text = " days(s)" & vbCrLf & "                                 <br />                               " & vbCrLf & vbCrLf & "                                 <br />" & vbCrLf & "                                 " & vbCrLf & "                                  <strong>After an Active Directory account password is updated, wait for the following time period before starting any associated Password Reset Tasks (Dependencies):</strong>" & vbCrLf & "                                 <br />" & vbCrLf & "                                 "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 240226, 444, True})
         Return __ctrl
     End Function
@@ -602,7 +602,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
         __ctrl = New Global.System.Web.UI.LiteralControl
-        __ctrl.Text = " second(s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <br />                               " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                           </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <legend class=""title"">Miscellaneous Settings</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 <strong>Select which types of Password Lists are allowed to be configured to perform Password Resets:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "
+        __ctrl.Text = " second(s)" & vbCrLf & "                                 <br />                               " & vbCrLf & "                           </div>" & vbCrLf & "                        </fieldset>" & vbCrLf & "" & vbCrLf & "                    <br />" & vbCrLf & "" & vbCrLf & "                         <fieldset style=""height: 100%;"">" & vbCrLf & "                            <legend class=""title"">Miscellaneous Settings</legend>" & vbCrLf & "                             <div style=""padding: 10px;"">" & vbCrLf & "                                 <strong>Select which types of Password Lists are allowed to be configured to perform Password Resets:</strong>" & vbCrLf & "                                <br />" & vbCrLf & "                                "
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 240771, 606, True})
         Return __ctrl
     End Function

@@ -509,9 +509,9 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                <strong>Page Background Color:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & _
+        "                                                <br /><br />" & vbCrLf & _
+        "                                                <strong>Page Background Color:</strong>" & vbCrLf & _
         "                                                ")
 
 
@@ -568,7 +568,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & _
         "                                                    ")
 
 
@@ -639,10 +639,10 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                <td style=""vertical-align: top; width: 10px;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & vbCrLf & _
+        "                                                </td>" & vbCrLf & _
+        "                                                <td style=""vertical-align: top; width: 10px;""></td>" & vbCrLf & _
+        "                                                <td style=""vertical-align: top;"">" & vbCrLf & _
         "                                                     ")
 
 
@@ -697,30 +697,30 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "&nbsp;Note: It is recommended you use white or light background colors for better readability." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                <td style=""vertical-align: top; width: 10px""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                    <fieldset style=""width: 340px; height: 330px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                    <legend class=""title"">Custom CSS</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                        If you would like to customize certain CSS for Passwordstate as well, you can by creating a file called <strong>custom.css</strong> and placing it in the <strong>/App_Themes folder</strong>.<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                        You may also need to include the '!important' rule on your css styling, so they take precedence over existing styling in Passwordstate." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                         <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                        <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                        <legend class=""title"">Login Screen Background Image</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                                  Please select the background image you would like to show on the login screens in Passwordstate (gif, png, or jpg).                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "&nbsp;Note: It is recommended you use white or light background colors for better readability." & vbCrLf & _
+        "                                                </td>" & vbCrLf & _
+        "                                            </tr>" & vbCrLf & _
+        "                                        </table>" & vbCrLf & _
+        "                                    </fieldset>" & vbCrLf & _
+        "                                </td>" & vbCrLf & _
+        "                                <td style=""vertical-align: top; width: 10px""></td>" & vbCrLf & _
+        "                                <td style=""vertical-align: top;"">" & vbCrLf & _
+        "                                    <fieldset style=""width: 340px; height: 330px;"">" & vbCrLf & _
+        "                                    <legend class=""title"">Custom CSS</legend>" & vbCrLf & _
+        "                                        If you would like to customize certain CSS for Passwordstate as well, you can by creating a file called <strong>custom.css</strong> and placing it in the <strong>/App_Themes folder</strong>.<br /><br />" & vbCrLf & _
+        "                                        You may also need to include the '!important' rule on your css styling, so they take precedence over existing styling in Passwordstate." & vbCrLf & _
+        "                                       " & vbCrLf & _
+        "                                    </fieldset>" & vbCrLf & _
+        "                                </td>" & vbCrLf & _
+        "                            </tr>" & vbCrLf & _
+        "                        </table>" & vbCrLf & _
+        "                        " & vbCrLf & _
+        "                         <br />" & vbCrLf & _
+        "" & vbCrLf & _
+        "                        <fieldset style=""height: 100%;"">" & vbCrLf & _
+        "                        <legend class=""title"">Login Screen Background Image</legend>" & vbCrLf & _
+        "                                  Please select the background image you would like to show on the login screens in Passwordstate (gif, png, or jpg).                    " & vbCrLf & _
+        "                            <br /><br />" & vbCrLf & _
         "                            ")
 
 
@@ -778,7 +778,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & vbCrLf & _
         "                             ")
 
 
@@ -856,8 +856,8 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & _
+        "                            <br /><br />" & vbCrLf & _
         "                            ")
 
 
@@ -911,9 +911,9 @@ Partial Public Class admin_systemsettings_default_aspx
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl( _
-        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-        "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "" & vbCrLf & _
+        "                        </fieldset>" & vbCrLf & _
+        "                    </div>" & vbCrLf & _
         "                ")
 
 

@@ -32,10 +32,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control414() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>Logout URL:</strong> (You will be redirected to this URL when you log out of Passwordstate)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br /><br />" & vbCrLf & vbCrLf & _
+            "                            <strong>Logout URL:</strong> (You will be redirected to this URL when you log out of Passwordstate)" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 102083, 241, True})
         Return ctrl
@@ -67,19 +67,19 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control415() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <fieldset style=""width: 1130px; height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <legend class=""title"">Mobile Client SAML2 Authentication Settings</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            Please specify settings for your SAML2 Provider below for the Mobile Client.<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>X.509 Certificate:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br />" & vbCrLf & _
+            "                        </div>" & vbCrLf & _
+            "                    </fieldset>" & vbCrLf & _
+            "                        " & vbCrLf & _
+            "                    <br />" & vbCrLf & _
+            "                    <fieldset style=""width: 1130px; height: 100%;"">" & vbCrLf & _
+            "                    <legend class=""title"">Mobile Client SAML2 Authentication Settings</legend>" & vbCrLf & _
+            "                        <div style=""padding: 10px;"">" & vbCrLf & _
+            "                            Please specify settings for your SAML2 Provider below for the Mobile Client.<br /><br />" & vbCrLf & _
+            "                                                        " & vbCrLf & _
+            "                            <strong>X.509 Certificate:</strong>" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                                "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 102426, 687, True})
         Return ctrl
@@ -113,10 +113,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control416() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>Certificate Type</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br /><br />" & vbCrLf & _
+            "                            " & vbCrLf & _
+            "                            <strong>Certificate Type</strong><br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 103260, 173, True})
         Return ctrl
@@ -190,10 +190,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control420() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>IDP Target URL:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                            <br /><br />" & vbCrLf & vbCrLf & _
+            "                            <strong>IDP Target URL:</strong>" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 103823, 172, True})
         Return ctrl
@@ -225,10 +225,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control421() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>IDP Issuer URL:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br /><br />" & vbCrLf & vbCrLf & _
+            "                            <strong>IDP Issuer URL:</strong>" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 104104, 174, True})
         Return ctrl
@@ -260,10 +260,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control422() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>Audience Restriction:</strong> (Mandatory for Azure AD and AFDS)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br /><br />" & vbCrLf & vbCrLf & _
+            "                            <strong>Audience Restriction:</strong> (Mandatory for Azure AD and AFDS)" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 104387, 214, True})
         Return ctrl
@@ -295,10 +295,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control423() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <strong>Logout URL:</strong> (You will be redirected to this URL when you log out of Passwordstate)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br /><br />" & vbCrLf & vbCrLf & _
+            "                            <strong>Logout URL:</strong> (You will be redirected to this URL when you log out of Passwordstate)" & vbCrLf & _
+            "                            <br />" & vbCrLf & _
             "                            "
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 104716, 241, True})
         Return ctrl
@@ -330,20 +330,20 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control424() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <fieldset style=""width: 1130px; height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <legend class=""title"">RADIUS Authentication Settings</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            Please specify settings for your RADIUS server below.<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <table style=""border: 0px; padding: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Server IP Address of RADIUS Server:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & vbCrLf & _
+            "                            <br />" & vbCrLf & _
+            "                        </div>" & vbCrLf & _
+            "                    </fieldset>" & vbCrLf & _
+            "                        " & vbCrLf & _
+            "                    <br />" & vbCrLf & vbCrLf & _
+            "                    <fieldset style=""width: 1130px; height: 100%;"">" & vbCrLf & _
+            "                    <legend class=""title"">RADIUS Authentication Settings</legend>" & vbCrLf & _
+            "                        <div style=""padding: 10px;"">" & vbCrLf & _
+            "                            Please specify settings for your RADIUS server below.<br /><br />" & vbCrLf & vbCrLf & _
+            "                            <table style=""border: 0px; padding: 0px;"">" & vbCrLf & _
+            "                                <tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Server IP Address of RADIUS Server:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 105063, 880, True})
         Return ctrl
@@ -375,11 +375,11 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control425() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Server Port Number:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr>" & vbCrLf & _
+            "                                <tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Server Port Number:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106043, 374, True})
         Return ctrl
@@ -411,10 +411,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control426() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>RADIUS Secret:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>RADIUS Secret:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106519, 335, True})
         Return ctrl
@@ -446,10 +446,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control427() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Number of Retries:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Number of Retries:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106952, 339, True})
         Return ctrl
@@ -481,10 +481,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control428() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Send Timeout:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Send Timeout:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107390, 334, True})
         Return ctrl
@@ -516,10 +516,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control429() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = " in seconds</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Receive Timeout:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = " in seconds</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Receive Timeout:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107827, 348, True})
         Return ctrl
@@ -551,10 +551,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control430() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = " in seconds</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Time to Live (TTL):</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = " in seconds</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Time to Live (TTL):</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108281, 351, True})
         Return ctrl
@@ -586,10 +586,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control431() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Logo Description:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Logo Description:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108727, 338, True})
         Return ctrl
@@ -621,10 +621,10 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControl__control432() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
-        ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </tr><tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Login Screen Description:</strong></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "</td>" & vbCrLf & _
+            "                                </tr><tr>" & vbCrLf & _
+            "                                    <td style=""width: 230px; vertical-align: top;""><strong>Login Screen Description:</strong></td>" & vbCrLf & _
+            "                                    <td style=""width: 10px; vertical-align: top;"">&nbsp;</td>" & vbCrLf & _
             "                                    <td style=""vertical-align: top;"">"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 109171, 346, True})
         Return ctrl
