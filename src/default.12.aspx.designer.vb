@@ -9,7 +9,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "One-Time Password"
         __ctrl.Value = "7"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177532, 62, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177532, 62, False})
         Return __ctrl
     End Function
 
@@ -20,7 +20,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "RADIUS Authentication"
         __ctrl.Value = "8"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177624, 66, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177624, 66, False})
         Return __ctrl
     End Function
 
@@ -31,7 +31,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "SecurID Authentication"
         __ctrl.Value = "9"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177720, 67, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177720, 67, False})
         Return __ctrl
     End Function
 
@@ -42,7 +42,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "YubiKey Authentication"
         __ctrl.Value = "21"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177817, 68, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177817, 68, False})
         Return __ctrl
     End Function
 
@@ -53,7 +53,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and Mobile Pin Number"
         __ctrl.Value = "10"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177915, 70, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 177915, 70, False})
         Return __ctrl
     End Function
 
@@ -64,7 +64,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and Email Temporary Pin Code"
         __ctrl.Value = "11"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178015, 77, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178015, 77, False})
         Return __ctrl
     End Function
 
@@ -75,7 +75,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and AuthAnvil Authentication"
         __ctrl.Value = "12"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178122, 77, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178122, 77, False})
         Return __ctrl
     End Function
 
@@ -86,7 +86,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and Google Authenticator"
         __ctrl.Value = "13"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178229, 73, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178229, 73, False})
         Return __ctrl
     End Function
 
@@ -97,7 +97,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and Duo Authentication"
         __ctrl.Value = "14"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178332, 71, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178332, 71, False})
         Return __ctrl
     End Function
 
@@ -108,7 +108,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and SafeNet Authentication"
         __ctrl.Value = "15"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178433, 75, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178433, 75, False})
         Return __ctrl
     End Function
 
@@ -119,7 +119,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and One-Time Password"
         __ctrl.Value = "16"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178538, 70, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178538, 70, False})
         Return __ctrl
     End Function
 
@@ -130,7 +130,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and RADIUS Authentication"
         __ctrl.Value = "17"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178638, 74, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178638, 74, False})
         Return __ctrl
     End Function
 
@@ -141,7 +141,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and SecurID Authentication"
         __ctrl.Value = "18"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178742, 75, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178742, 75, False})
         Return __ctrl
     End Function
 
@@ -152,7 +152,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "AD and YubiKey Authentication"
         __ctrl.Value = "22"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178847, 75, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178847, 75, False})
         Return __ctrl
     End Function
 
@@ -163,7 +163,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "SAML2 Authentication"
         __ctrl.Value = "20"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178952, 66, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 178952, 66, False})
         Return __ctrl
     End Function
 
@@ -248,12 +248,12 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "MobileAuthenticationOption"
         __ctrl.Skin = "Metro"
-        __ctrl.CausesValidation = CType(False,Boolean)
+        __ctrl.CausesValidation = False
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(330, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(300, Global.System.Web.UI.WebControls.UnitType.Pixel)
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         Me.__BuildControl__control763(__ctrl.Items)
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 176520, 2576, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 176520, 2576, False})
         Return __ctrl
     End Function
 
@@ -262,7 +262,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & vbCrLf & "                         <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>Please select" &
             " the Theme you would like to use with the Mobile Client:</strong>&nbsp;<br />" & vbCrLf & "                        ")
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179096, 195, CType(True,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179096, 195, True})
         Return __ctrl
     End Function
 
@@ -273,7 +273,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Fiori"
         __ctrl.Value = "kendo.mobile.fiori.min.css"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179434, 75, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179434, 75, False})
         Return __ctrl
     End Function
 
@@ -284,7 +284,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Flat"
         __ctrl.Value = "kendo.mobile.flat.min.css"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179539, 73, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179539, 73, False})
         Return __ctrl
     End Function
 
@@ -295,7 +295,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Material"
         __ctrl.Value = "kendo.mobile.material.min.css"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179670, 81, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179670, 81, False})
         Return __ctrl
     End Function
 
@@ -306,7 +306,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Nova"
         __ctrl.Value = "kendo.mobile.nova.min.css"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179825, 73, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179825, 73, False})
         Return __ctrl
     End Function
 
@@ -317,7 +317,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Office365"
         __ctrl.Value = "kendo.mobile.office365.min.css"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179972, 83, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179972, 83, False})
         Return __ctrl
     End Function
 
@@ -350,7 +350,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.Skin = "Metro"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(330, Global.System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control788(__ctrl.Items)
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179291, 886, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 179291, 886, False})
         Return __ctrl
     End Function
 
@@ -360,7 +360,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & "" & vbCrLf & "                    <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>The Mobile Acc" &
             "ess Pin Number for user authentication must be a minimum length of:</strong>&nbsp" &
             ";<br />" & vbCrLf & "                        ")
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180177, 202, CType(True,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180177, 202, True})
         Return __ctrl
     End Function
 
@@ -371,7 +371,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "4"
         __ctrl.Value = "4"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180535, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180535, 46, False})
         Return __ctrl
     End Function
 
@@ -382,7 +382,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "5"
         __ctrl.Value = "5"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180611, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180611, 46, False})
         Return __ctrl
     End Function
 
@@ -393,7 +393,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "6"
         __ctrl.Value = "6"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180687, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180687, 46, False})
         Return __ctrl
     End Function
 
@@ -404,7 +404,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "7"
         __ctrl.Value = "7"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180763, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180763, 46, False})
         Return __ctrl
     End Function
 
@@ -415,7 +415,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "8"
         __ctrl.Value = "8"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180839, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180839, 46, False})
         Return __ctrl
     End Function
 
@@ -426,7 +426,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "9"
         __ctrl.Value = "9"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180915, 46, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180915, 46, False})
         Return __ctrl
     End Function
 
@@ -437,7 +437,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "10"
         __ctrl.Value = "10"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180991, 48, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180991, 48, False})
         Return __ctrl
     End Function
 
@@ -476,7 +476,7 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.Skin = "Metro"
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(45, Global.System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control795(__ctrl.Items)
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180379, 782, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 180379, 782, False})
         Return __ctrl
     End Function
 
@@ -485,7 +485,7 @@ Partial Public Class admin_systemsettings_default_aspx
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("" & vbCrLf & "" & vbCrLf & "                    <br /><br /><br />" & vbCrLf & "" & vbCrLf & "                    <strong>The Inactivity" &
             " Timeout for Mobile Access is (mins):</strong>&nbsp;<br />" & vbCrLf & "                    ")
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 181161, 168, CType(True,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 181161, 168, True})
         Return __ctrl
     End Function
 
@@ -496,9 +496,9 @@ Partial Public Class admin_systemsettings_default_aspx
         Me.MobileTimeout = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "MobileTimeout"
-        __ctrl.MaxLength = CType(100,Integer)
+        __ctrl.MaxLength = 100
         __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(170, Global.System.Web.UI.WebControls.UnitType.Pixel)
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 181329, 92, CType(False,Boolean)})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 181329, 92, False})
         Return __ctrl
     End Function
 

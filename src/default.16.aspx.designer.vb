@@ -388,10 +388,8 @@ Partial Public Class admin_systemsettings_default_aspx
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "CodePage"
         comboBox.Skin = "Metro"
-        Dim size As New Unit(420.0, UnitType.Pixel)
-        comboBox.Width = size
-        size = New Unit(300.0, UnitType.Pixel)
-        comboBox.MaxHeight = size
+        comboBox.Width = New Unit(420.0, UnitType.Pixel)
+        comboBox.MaxHeight = New Unit(300.0, UnitType.Pixel)
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 10px;")
         __BuildControl__control816(comboBox.Items)
         Dim traceData(4) As Object

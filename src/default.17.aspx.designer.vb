@@ -221,9 +221,7 @@ Partial Public Class admin_systemsettings_default_aspx
         built.ApplyStyleSheetSkin(Me)
         built.ID = "PrivatePasswordListTitle"
         built.MaxLength = 50
-        Dim titleBox As TextBox = built
-        Dim boxWidth As Unit = New Unit(330.0, UnitType.Pixel)
-        titleBox.Width = boxWidth
+        built.Width = New Unit(330.0, UnitType.Pixel)
         Dim currentPage As admin_systemsettings_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = built
@@ -327,9 +325,7 @@ Partial Public Class admin_systemsettings_default_aspx
         built.ApplyStyleSheetSkin(Me)
         built.ID = "SharedPasswordListTitle"
         built.MaxLength = 50
-        Dim titleBox As TextBox = built
-        Dim boxWidth As Unit = New Unit(330.0, UnitType.Pixel)
-        titleBox.Width = boxWidth
+        built.Width = New Unit(330.0, UnitType.Pixel)
         Dim currentPage As admin_systemsettings_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = built

@@ -214,8 +214,8 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbarBasic.xml"
         __ctrl.ToolbarMode = CType(1, Global.Telerik.Web.UI.EditorToolbarMode)
         __ctrl.StripFormattingOnPaste = CType(512, Global.Telerik.Web.UI.EditorStripFormattingOptions)
-        __ctrl.EditModes = CType(System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditModes), 5), Global.Telerik.Web.UI.EditModes)
-        __ctrl.ContentFilters = CType(System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditorFilters), 98947), Global.Telerik.Web.UI.EditorFilters)
+        __ctrl.EditModes = CType(5, Global.Telerik.Web.UI.EditModes)
+        __ctrl.ContentFilters = CType(98947, Global.Telerik.Web.UI.EditorFilters)
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: 5px;")
 
         Me.__BuildControl__control1256(__ctrl.CssFiles)

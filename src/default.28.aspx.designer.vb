@@ -264,7 +264,7 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControlRadCodeBlock2() As Global.Telerik.Web.UI.RadCodeBlock
         Dim codeBlock As New Global.Telerik.Web.UI.RadCodeBlock()
         RadCodeBlock2 = codeBlock
-        DirectCast(codeBlock, Global.System.Web.UI.Control).ID = "RadCodeBlock2"
+        codeBlock.ID = "RadCodeBlock2"
         Dim scriptLiteral As Global.System.Web.UI.LiteralControl = __BuildControl__control1359()
         Dim parser As Global.System.Web.UI.IParserAccessor = codeBlock
         parser.AddParsedSubObject(scriptLiteral)

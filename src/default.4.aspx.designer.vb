@@ -102,9 +102,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.MaxLength = 100
 
-        Dim __unitWidth As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-
-        __ctrl.Width = __unitWidth
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 121890, 87, False})
 
@@ -140,9 +138,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.MaxLength = 100
 
-        Dim __unitWidth As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-
-        __ctrl.Width = __unitWidth
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 122422, 97, False})
 
@@ -429,9 +425,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.MaxLength = 100
 
-        Dim __unitWidth As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-
-        __ctrl.Width = __unitWidth
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 124464, 89, False})
 
@@ -659,9 +653,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.MaxLength = 100
 
-        Dim __unitWidth As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-
-        __ctrl.Width = __unitWidth
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 126367, 89, False})
 

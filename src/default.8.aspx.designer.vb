@@ -105,8 +105,8 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControlEmailOptionsPage() As Global.Telerik.Web.UI.RadPageView
         Dim __ctrl As Global.Telerik.Web.UI.RadPageView = New Global.Telerik.Web.UI.RadPageView()
         Me.EmailOptionsPage = __ctrl
-        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Global.System.Web.UI.Control).ID = "EmailOptionsPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "EmailOptionsPage"
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(Me.__BuildControl__control572())
         __parser.AddParsedSubObject(Me.__BuildControlFailedLoginAttemptsAlert())
@@ -380,8 +380,8 @@ Partial Public Class admin_systemsettings_default_aspx
     Private Function __BuildControlFolderOptionsPage() As Global.Telerik.Web.UI.RadPageView
         Dim __ctrl As Global.Telerik.Web.UI.RadPageView = New Global.Telerik.Web.UI.RadPageView()
         Me.FolderOptionsPage = __ctrl
-        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Global.System.Web.UI.Control).ID = "FolderOptionsPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "FolderOptionsPage"
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(Me.__BuildControl__control619())
         __parser.AddParsedSubObject(Me.__BuildControlShowManageFolderPermissions())
