@@ -252,12 +252,12 @@ Partial Public Class admin_systemsettings_default_aspx
         ctrl.Visible = True
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "padding-top: 5px; padding-left: 7px;")
         Dim literal1 As LiteralControl = __BuildControl__control1143()
-        Dim textBox1 As TextBox
+        Dim autoHideBox As TextBox
         Dim literal2 As LiteralControl
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(literal1)
-        textBox1 = __BuildControlAutoHidePasswords()
-        parser.AddParsedSubObject(textBox1)
+        autoHideBox = __BuildControlAutoHidePasswords()
+        parser.AddParsedSubObject(autoHideBox)
         literal2 = __BuildControl__control1144()
         parser.AddParsedSubObject(literal2)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 232938, 304, False})

@@ -28,9 +28,9 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ID = "UsageTrackingPage"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        Dim ctrl_vb As Global.System.Web.UI.LiteralControl
-        ctrl_vb = Me.__BuildControl__control1239()
-        __parser.AddParsedSubObject(ctrl_vb)
+        Dim ctrl_literal1239 As Global.System.Web.UI.LiteralControl
+        ctrl_literal1239 = Me.__BuildControl__control1239()
+        __parser.AddParsedSubObject(ctrl_literal1239)
 
         Dim ctrl_html As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl_html = Me.__BuildControlUsageTrackingDIV()
@@ -251,9 +251,9 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ID = "UAPPage"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        Dim ctrl_vb As Global.System.Web.UI.LiteralControl
-        ctrl_vb = Me.__BuildControl__control1250()
-        __parser.AddParsedSubObject(ctrl_vb)
+        Dim ctrl_literal1250 As Global.System.Web.UI.LiteralControl
+        ctrl_literal1250 = Me.__BuildControl__control1250()
+        __parser.AddParsedSubObject(ctrl_literal1250)
 
         Dim ctrl_radComboBox As Global.Telerik.Web.UI.RadComboBox
         ctrl_radComboBox = Me.__BuildControlUAPComboBox()
@@ -303,9 +303,9 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.CssClass = "multiPage"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        Dim ctrl_vb As Global.System.Web.UI.LiteralControl
-        ctrl_vb = Me.__BuildControl__control72()
-        __parser.AddParsedSubObject(ctrl_vb)
+        Dim ctrl_literal72 As Global.System.Web.UI.LiteralControl
+        ctrl_literal72 = Me.__BuildControl__control72()
+        __parser.AddParsedSubObject(ctrl_literal72)
 
         Dim ctrl_radPageView As Global.Telerik.Web.UI.RadPageView
         ctrl_radPageView = Me.__BuildControlActiveDirectoryOptionsPage()
@@ -474,9 +474,9 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.OnClientClick = "return checkPageValid()"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        Dim ctrl_vb As Global.System.Web.UI.LiteralControl
-        ctrl_vb = Me.__BuildControl__control1261()
-        __parser.AddParsedSubObject(ctrl_vb)
+        Dim ctrl_literal1261 As Global.System.Web.UI.LiteralControl
+        ctrl_literal1261 = Me.__BuildControl__control1261()
+        __parser.AddParsedSubObject(ctrl_literal1261)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 267225, 152, False})
 
@@ -523,9 +523,9 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.OnClientClick = "return checkPageValid()"
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        Dim ctrl_vb As Global.System.Web.UI.LiteralControl
-        ctrl_vb = Me.__BuildControl__control1263()
-        __parser.AddParsedSubObject(ctrl_vb)
+        Dim ctrl_literal1263 As Global.System.Web.UI.LiteralControl
+        ctrl_literal1263 = Me.__BuildControl__control1263()
+        __parser.AddParsedSubObject(ctrl_literal1263)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 267387, 140, False})
 

@@ -604,23 +604,23 @@ Partial Public Class admin_systemsettings_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "BackgroundColorPalettePanel"
 
-        Dim t As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control529()
+        Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control529()
 
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(t)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim t1 As Global.Telerik.Web.UI.RadComboBox = Me.__BuildControlBackgroundColorPalette()
-        __parser.AddParsedSubObject(t1)
+        Dim __ctrl2 As Global.Telerik.Web.UI.RadComboBox = Me.__BuildControlBackgroundColorPalette()
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim t2 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control551()
-        __parser.AddParsedSubObject(t2)
+        Dim __ctrl3 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control551()
+        __parser.AddParsedSubObject(__ctrl3)
 
-        Dim t3 As Global.Telerik.Web.UI.RadColorPicker = Me.__BuildControlBackgroundPalettePreview()
-        __parser.AddParsedSubObject(t3)
+        Dim __ctrl4 As Global.Telerik.Web.UI.RadColorPicker = Me.__BuildControlBackgroundPalettePreview()
+        __parser.AddParsedSubObject(__ctrl4)
 
-        Dim t4 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control552()
-        __parser.AddParsedSubObject(t4)
+        Dim __ctrl5 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control552()
+        __parser.AddParsedSubObject(__ctrl5)
         Me.__PageInspector_SetTraceData( _
         __ctrl, Nothing, 133056, 3211, False)
 

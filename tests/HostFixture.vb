@@ -14,10 +14,10 @@ Public Class HostFixture
     Public ReadOnly WebRoot As String = Path.Combine(Root, "src")
     Public ReadOnly Url As String
     Private ReadOnly port As Integer = FreePort()
-    Private ReadOnly keptFiles As String() = {"App_Data", "images/logos", "mobile/images", "images/selfdestruct"}
+    Private ReadOnly keptFolders As String() = {"App_Data", "images/logos", "mobile/images", "images/selfdestruct"}
 
     Public Sub New()
-        For Each kept In keptFiles
+        For Each kept In keptFolders
             Dim folder = Path.Combine(WebRoot, kept)
             If Directory.Exists(folder) Then Directory.Move(folder, folder & ".kept-by-tests")
         Next
@@ -45,7 +45,7 @@ Public Class HostFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Script("stop.sh")
-        For Each kept In keptFiles
+        For Each kept In keptFolders
             Dim folder = Path.Combine(WebRoot, kept)
             If Directory.Exists(folder) Then Directory.Delete(folder, True)
             If Directory.Exists(folder & ".kept-by-tests") Then Directory.Move(folder & ".kept-by-tests", folder)

@@ -57,8 +57,8 @@ Partial Public Class admin_systemsettings_default
     End Property
 
     Private Sub Page_Init(sender As Object, e As EventArgs) Handles Me.Init
-        For Each specific In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures)
-            LocaleComboBox.Items.Add(New RadComboBoxItem With {.Text = specific.DisplayName, .Value = specific.Name})
+        For Each specificCulture In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures)
+            LocaleComboBox.Items.Add(New RadComboBoxItem With {.Text = specificCulture.DisplayName, .Value = specificCulture.Name})
         Next
     End Sub
 

@@ -43,7 +43,7 @@ Public Class RadAsyncUpload
         writer.AddAttribute(HtmlTextWriterAttribute.Type, "file")
         writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
         writer.AddAttribute("accept", String.Join(",", AllowedFileExtensions))
-        Dim allowed = "['" & String.Join("','", AllowedFileExtensions.Select(Function(x) x.ToLowerInvariant())) & "']"
+        Dim allowed = "['" & String.Join("','", AllowedFileExtensions.Select(Function(extension) extension.ToLowerInvariant())) & "']"
         writer.AddAttribute(HtmlTextWriterAttribute.Onchange,
             "var name = this.value.split(/[\\/]/).pop(), args = { get_fileName: function () { return name; } };" &
             " if (!name) { " & CallScript(OnClientFileUploadRemoved) & " }" &
