@@ -408,7 +408,7 @@ Namespace ASP
             __ctrl.ID = "BasePalettePreview"
             __ctrl.EnableCustomColor = True
             __ctrl.Skin = "Metro"
-            __ctrl.Preset = CType(7, Global.Telerik.Web.UI.ColorPreset)
+            __ctrl.Preset = Global.Telerik.Web.UI.ColorPreset.Median
             __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(200.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 131347, 194, False})
             Return __ctrl
