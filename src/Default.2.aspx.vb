@@ -19,8 +19,8 @@ Namespace ASP
             ' rules. A new entry goes where that order puts it. For example, "Chinese Traditional
             ' (Eten)" comes before "(Mac)" because 'E' is 0x45 and 'M' is 0x4D.
             item.Text = "Chinese Traditional (Eten)"
-            ' Value is the string a selection yields, separate from the label shown. Each Value in
-            ' this list is unique, so a stored value leads back to one item. Its spelling and
+            ' Value is the string a selection yields, separate from the label shown. Values in this
+            ' list are not all unique ("iso-2022-jp" appears twice). Each Value's spelling and
             ' mixed case are kept exactly as written, for example "x-Chinese-Eten" beside
             ' "x-mac-chinesetrad".
             item.Value = "x-Chinese-Eten"
@@ -76,7 +76,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "Cyrillic (ISO)"
             ' Cyrillic (ISO) keeps the "iso-8859-5" form, like the Estonian and Greek ISO entries.
-            ' Every ISO Value here is written in lower case.
+            ' Every ISO Value here begins with a lower-case "iso".
             item.Value = "iso-8859-5"
             item.ToolTip = "CodePage = iso-8859-5"
             Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 187422, 100, False})
@@ -226,7 +226,7 @@ Namespace ASP
             Dim item As Telerik.Web.UI.RadComboBoxItem = New Telerik.Web.UI.RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             ' "Greek, Modern (DOS)" sorts after "Greek (Windows)". At the sixth character ','
-            ' (0x2C) follows '(' (0x28), so every "Greek (" entry comes first.
+            ' (0x2C) follows the space (0x20), so every "Greek (" entry comes first.
             item.Text = "Greek, Modern (DOS)"
             item.Value = "ibm869"
             item.ToolTip = "CodePage = ibm869"
