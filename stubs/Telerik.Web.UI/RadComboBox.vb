@@ -30,7 +30,7 @@ Public Class RadComboBox
         End Set
     End Property
 
-    Public Property SelectedIndex As Integer
+    Public ReadOnly Property SelectedIndex As Integer
         Get
             Dim chosen = SelectedValue
             For i = 0 To Items.Count - 1
@@ -38,9 +38,6 @@ Public Class RadComboBox
             Next
             Return -1
         End Get
-        Set(value As Integer)
-            SelectedValue = If(value < 0, "", Items(value).Value)
-        End Set
     End Property
 
     Public ReadOnly Property SelectedItem As RadComboBoxItem
