@@ -10,7 +10,6 @@ Partial Public Class admin_systemsettings_default_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator8() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator8 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -27,13 +26,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 312
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1289() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -42,13 +39,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator9() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator9 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -65,13 +60,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 310
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1290() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -80,13 +73,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator10() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator10 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -103,13 +94,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 317
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1291() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -118,13 +107,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator18() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator18 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -141,13 +128,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 312
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1292() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -156,13 +141,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator11() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator11 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -179,13 +162,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 298
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1293() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -194,13 +175,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator12() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator12 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -217,13 +196,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 285
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1294() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -232,13 +209,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator13() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator13 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -255,13 +230,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 298
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1295() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -270,13 +243,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator14() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator14 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -293,13 +264,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 285
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1296() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -308,13 +277,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator15() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator15 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -331,13 +298,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 298
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1297() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -346,13 +311,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator16() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator16 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -369,13 +332,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 285
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1298() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -384,13 +345,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator17() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator17 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -406,13 +365,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 308
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1299() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -421,13 +378,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator19() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator19 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -443,13 +398,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 301
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1300() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -458,13 +411,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator20() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator20 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -480,13 +431,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 303
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1301() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -495,13 +444,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator21() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator21 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -517,13 +464,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 297
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1302() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -532,13 +477,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator22() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator22 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -554,13 +497,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 309
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1303() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -569,13 +510,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator23() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator23 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -591,13 +530,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 310
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1304() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -606,13 +543,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator24() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator24 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -628,13 +563,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 325
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1305() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -643,13 +576,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator25() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator25 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -665,13 +596,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 339
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1306() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -680,13 +609,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator26() As RegularExpressionValidator
-        Dim builtControl As RegularExpressionValidator
         Dim validator As New RegularExpressionValidator()
         RegularExpressionValidator26 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -702,13 +629,11 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 341
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = validator
-        Return builtControl
+        Return validator
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1307() As LiteralControl
-        Dim builtControl As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -717,8 +642,7 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        builtControl = literal
-        Return builtControl
+        Return literal
     End Function
 
 End Class
