@@ -1,6 +1,6 @@
 '------------------------------------------------------------------------------
 ' The page's control fields: one for each control that a builder of the page class assigns.
-' The seven that default.6.aspx.designer.vb declares itself are not repeated here.
+' The seven that admin_systemsettings_default_aspx.Branding.BackgroundPaletteAndImage.vb declares itself are not repeated here.
 '------------------------------------------------------------------------------
 
 Partial Public Class admin_systemsettings_default
